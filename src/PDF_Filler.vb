@@ -142,14 +142,10 @@ Public Class PDF_Filler
         End Function
 
         Public Shared Function get_b_e_k_formfield() As String
-            ' Unlike the other row prefixes in this class, this one has no "0.0" levels, so its
-            ' children hang directly below 155.
-            get_b_e_k_formfield = "155."
+            get_b_e_k_formfield = "155.0.0."
         End Function
 
         Public Shared Function get_b_e_k__14formfield() As String
-            ' This contains the "0.0.14." levels that get_b_e_k_formfield does not have. The two
-            ' prefixes lead to different parts of the field tree.
             get_b_e_k__14formfield = "155.0.0.14."
         End Function
 

@@ -29,6 +29,8 @@ Public Class PDF_FillerTests
         ' The total field follows the last receipt group, 50 after its start.
         Assert.Equal(PDF_Filler.PDF_Filler.BRB.get_gesamtsumme_formfield(),
                      brb & (PDF_Filler.PDF_Filler.BRB.get_kinder_belegstart_formfield() + 50))
+        ' LSA's receipt rows past 13 sit below row 14 of the column's own prefix.
+        Assert.Equal(PDF_Filler.PDF_Filler.LSA.get_b_e_k_formfield() & "14.", PDF_Filler.PDF_Filler.LSA.get_b_e_k__14formfield())
     End Sub
 
     <Fact>
