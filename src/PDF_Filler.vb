@@ -21,9 +21,8 @@ Public Class PDF_Filler
 
     Public Shared Function Name() As String
         ' This reads the same assembly as Version, so it gives the simple name of the assembly
-        ' that holds this class. GetName().Name is already a String, and ToString returns it
-        ' unchanged.
-        Name = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name.ToString
+        ' that holds this class.
+        Name = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
     End Function
 
     ''' <summary>
